@@ -34,7 +34,7 @@ Public Class PageTests
 	<InlineData("ChangeSheets.aspx")>
 	<InlineData("Nested.aspx")>
 	Public Sub PageOpensWithItsForm(page As String)
-		Assert.Matches("<form method=""post"" action=""" & page & """", Open(page))
+		Assert.Contains("<form method=""post"" action=""" & page & """", Open(page))
 	End Sub
 
 	<Fact>
