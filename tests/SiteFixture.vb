@@ -26,7 +26,10 @@ Public Class SiteFixture
 				If Client.GetAsync("WebForm1.aspx").Result.IsSuccessStatusCode Then Exit Do
 			Catch ex As AggregateException
 			End Try
-			If server.HasExited OrElse Date.Now > deadline Then Throw New Exception("The site did not start.")
+			If server.HasExited OrElse Date.Now > deadline Then
+				Dispose()
+				Throw New Exception("The site did not start.")
+			End If
 			Threading.Thread.Sleep(500)
 		Loop
 	End Sub
